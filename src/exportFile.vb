@@ -1,0 +1,4 @@
+' Finished by its own issue.
+Public Class exportFile
+    Inherits Form
+End Class

@@ -1,0 +1,5 @@
+' Finished by its own issue.
+Public Class formPoolTotals
+    Inherits Form
+    Public xid As String, xrc As Integer
+End Class

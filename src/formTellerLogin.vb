@@ -1,0 +1,4 @@
+' Finished by its own issue.
+Public Class formTellerLogin
+    Inherits Form
+End Class

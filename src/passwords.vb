@@ -1,0 +1,4 @@
+' Finished by its own issue.
+Public Class passwords
+    Inherits Form
+End Class

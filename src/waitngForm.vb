@@ -1,0 +1,2 @@
+Public Class waitngForm
+End Class

@@ -1,0 +1,76 @@
+' The web methods of the stand-in, each computed from the data read at start; what calls change is
+' kept in that data, in memory.
+Public Class Service
+    Friend site As String
+    Friend ReadOnly data As XElement
+
+    Public Sub New(doc As XDocument)
+        data = doc.Root
+    End Sub
+
+    Public Function getAxsDate() As String
+        Return Date.Today.ToString("yyyy-MM-dd")
+    End Function
+
+    Public Function GetCommunity(cmy As String) As Community
+        Dim c = data.<community>.FirstOrDefault(Function(x) x.@cmy = cmy)
+        If c Is Nothing Then Return New Community With {.exm = "COMMUNITY NOT FOUND"}
+        Return New Community With {.exm = "success", .nog = c.<org>.Count, .org = c.<org>.Select(
+            Function(o) New Organization With {.org = o.@org, .bnk = o.@bnk, .ngp = o.<grp>.Count, .grp = o.<grp>.Select(
+            Function(g) New Group With {.grp = g.@grp, .exx = CDbl(g.@exx), .idl = CInt(g.@idl), .nvn = g.<ven>.Count, .ven = g.<ven>.Select(
+            Function(v) New Venue With {.ven = v.@ven, .lid = CLng(v.@lid)}).ToArray}).ToArray}).ToArray}
+    End Function
+
+    ' An unknown user or a wrong password gives a user of no group.
+    Public Function GetUserStatus(user As String, pass As String) As UserInfo
+        Dim u = data.<user>.FirstOrDefault(Function(x) x.@site = site AndAlso x.@user = user AndAlso x.@pass = pass)
+        If u Is Nothing Then Return New UserInfo With {.nam = "", .org = "", .grp = ""}
+        Return New UserInfo With {.nam = u.@nam, .lev = CInt(u.@lev), .org = u.@org, .grp = u.@grp}
+    End Function
+
+    Public Function GetTracks(cid As String) As Tracks
+        Return ToTracks(data.<track>)
+    End Function
+
+    Public Function GetTrack(tid As String) As Tracks
+        Return ToTracks(data.<track>.Where(Function(t) t.@tid = tid))
+    End Function
+
+    Private Function ToTracks(list As IEnumerable(Of XElement)) As Tracks
+        Return New Tracks With {.nts = list.Count, .trk = list.Select(Function(t) New Track With {.tid = t.@tid, .trk = t.@trk,
+            .dat = getAxsDate(), .crc = CInt(t.@crc), .nrs = CInt(t.@nrs), .rcs = CInt(t.@rcs), .rce = CInt(t.@rce)}).ToArray}
+    End Function
+    ' The current race of the track goes back to the first.
+    Public Function ResetProgram(tid As String) As String
+        Dim t = Find(data.<track>, "tid", tid)
+        t.@crc = "1"
+        Return "success"
+    End Function
+
+    Public Function notifyRaceOfficial(cmy As String, tid As String, race As String) As String
+        Dim t = Find(data.<track>, "tid", tid)
+        Dim r As Integer
+        If Not Integer.TryParse(race, r) OrElse r < CInt(t.@rcs) OrElse r > CInt(t.@rce) Then Return "REFUSED, " & tid & " HAS NO RACE " & race
+        t.Add(<notice cmy=<%= cmy %> race=<%= r %> time=<%= Date.Now.ToString("HH:mm:ss") %>/>)
+        Return "CONFIRMED"
+    End Function
+
+    Public Function GetBalance(bnk As String) As accountStatus
+        Return New accountStatus With {.bal = CDec(Find(data...<org>, "bnk", bnk).@bal)}
+    End Function
+
+    ' To the venue lid alone, else to every venue of the group.
+    Public Function SendMessage(lid As Long, grp As String, ven As String, text As String) As String
+        Dim venues = If(lid > 0, data...<ven>.Where(Function(v) CLng(v.@lid) = lid), Find(data...<grp>, "grp", grp).<ven>).ToList
+        For Each v In venues
+            v.Add(<msg><%= text %></msg>)
+        Next
+        Return "MESSAGE SENT TO " & venues.Count & " VENUES"
+    End Function
+
+    Private Function Find(list As IEnumerable(Of XElement), key As String, value As String) As XElement
+        Dim e = list.FirstOrDefault(Function(x) x.Attribute(key).Value = value)
+        If e Is Nothing Then Throw New ArgumentException(key.ToUpper & " " & value & " NOT FOUND")
+        Return e
+    End Function
+End Class
