@@ -92,7 +92,9 @@ Public Module Harness
             ' A dialog shown again is answered again.
             answered.Add(f)
             AddHandler f.VisibleChanged, Sub() answered.Remove(f)
-            answers.Dequeue()(f)
+            ' Answered from the dialog's own loop, so that this timer can answer a dialog the answer opens.
+            Dim answer = answers.Dequeue()
+            f.BeginInvoke(Sub() answer(f))
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose

@@ -2,7 +2,7 @@
 ' kept in that data, in memory.
 Public Class Service
     Friend site As String
-    Friend ReadOnly data As XElement
+    Public ReadOnly data As XElement
 
     Public Sub New(doc As XDocument)
         data = doc.Root
