@@ -78,11 +78,14 @@ Public Class LoginTests
     <Fact>
     Public Sub UnknownCommunityAndCancelEndTheProgram()
         NewService()
-        For Each keys In {"type --delay 20 ""NOWHERE" & vbLf & """", "key Escape"}
+        ' lets this process's closed windows go from the screen
+        Pump(500)
+        For Each keys In {"type --delay 20 NOWHERE", ""}
             Dim psi As New Diagnostics.ProcessStartInfo("mono", "TermGrpsDORLERIA.exe") With {.UseShellExecute = False, .RedirectStandardError = True, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory}
             psi.EnvironmentVariables("http_proxy") = DirectCast(Net.WebRequest.DefaultWebProxy, Net.WebProxy).Address.ToString
             Using p = Diagnostics.Process.Start(psi)
-                Diagnostics.Process.Start("xdotool", "search --sync --name ""TermGrps LOGIN"" windowfocus --sync " & keys).WaitForExit(30000)
+                Diagnostics.Process.Start("xdotool", "search --sync --onlyvisible --name ""TermGrps LOGIN"" windowfocus --sync " & keys).WaitForExit(30000)
+                Diagnostics.Process.Start("xdotool", If(keys = "", "key Escape", "key Return")).WaitForExit()
                 Dim ended = p.WaitForExit(30000)
                 If Not ended Then p.Kill()
                 Assert.True(ended, keys & p.StandardError.ReadToEnd)
