@@ -12,6 +12,8 @@ Public Module Harness
 
     ' A new stand-in with the shipped data, reached through the proxy as the program is.
     Public Sub NewService()
+        ' the opened reports go to no viewer
+        Environment.SetEnvironmentVariable("BROWSER", "true")
         port += 1
         svc = New WebService.Service(XDocument.Load(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data.xml")))
         WebService.Server.Start(port, svc)

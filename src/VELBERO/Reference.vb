@@ -92,6 +92,20 @@ Namespace VELBERO
             Return CType(results(0),String)
         End Function
         
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GetTransactions", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetTransactions(ByVal org As String, ByVal grp As String, ByVal lid As Long, ByVal sDate As Date, ByVal eDate As Date, ByVal mode As Integer) As System.Data.DataSet
+            Dim results() As Object = Me.Invoke("GetTransactions", New Object() {org, grp, lid, sDate, eDate, mode})
+            Return CType(results(0),System.Data.DataSet)
+        End Function
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GetEntries", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetEntries(ByVal tid As String, ByVal edate As Date) As System.Data.DataSet
+            Dim results() As Object = Me.Invoke("GetEntries", New Object() {tid, edate})
+            Return CType(results(0),System.Data.DataSet)
+        End Function
+        
     End Class
     
     '''<remarks/>

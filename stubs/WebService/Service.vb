@@ -68,6 +68,43 @@ Public Class Service
         Return "MESSAGE SENT TO " & venues.Count & " VENUES"
     End Function
 
+    ' The group's tickets in the dates, of the venue lid alone when lid > 0; amounts at source, local
+    ' (the group's exx) or US dollar (the community's usd) for mode 0, 1 or 2.
+    Public Function GetTransactions(org As String, grp As String, lid As Long, sDate As Date, eDate As Date, mode As Integer) As DataSet
+        Dim g = Find(Find(data...<org>, "org", org).<grp>, "grp", grp)
+        Dim rate = {1D, CDec(g.@exx), CDec(g.Parent.Parent.@usd)}(mode)
+        Dim t = Table("tickets", "tkt", "dat", "ven", "tel", "typ", "tid", "rce", "pol", "sel")
+        t.Columns.Add("amt", GetType(Decimal))
+        For Each v In g.<ven>.Where(Function(x) lid = 0 OrElse CLng(x.@lid) = lid)
+            For Each k In data.<ticket>.Where(Function(x) x.@lid = v.@lid)
+                Dim d = Date.Today.AddDays(CInt(k.@day))
+                If d >= sDate.Date AndAlso d <= eDate.Date Then t.Rows.Add(k.@tkt, d.ToString("yyyy-MM-dd"), v.@ven, k.@tel, k.@typ, k.@tid, k.@rce, k.@pol, k.@sel, Math.Round(CDec(k.@amt) * rate, 2))
+            Next
+        Next
+        Return t.DataSet
+    End Function
+
+    ' The track's runners of that date.
+    Public Function GetEntries(tid As String, edate As Date) As DataSet
+        Dim t = Table("entries")
+        t.Columns.Add("rce", GetType(Integer))
+        t.Columns.Add("pgm", GetType(Integer))
+        t.Columns.Add("nam")
+        t.Columns.Add("jky")
+        For Each e In data.<entry>.Where(Function(x) x.@tid = tid AndAlso Date.Today.AddDays(CInt(x.@day)) = edate.Date)
+            t.Rows.Add(e.@rce, e.@pgm, e.@nam, e.@jky)
+        Next
+        Return t.DataSet
+    End Function
+
+    Private Function Table(name As String, ParamArray columns() As String) As DataTable
+        Dim t = New DataSet(name).Tables.Add(name)
+        For Each c In columns
+            t.Columns.Add(c)
+        Next
+        Return t
+    End Function
+
     Private Function Find(list As IEnumerable(Of XElement), key As String, value As String) As XElement
         Dim e = list.FirstOrDefault(Function(x) x.Attribute(key).Value = value)
         If e Is Nothing Then Throw New ArgumentException(key.ToUpper & " " & value & " NOT FOUND")
