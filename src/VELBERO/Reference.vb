@@ -106,6 +106,40 @@ Namespace VELBERO
             Return CType(results(0),System.Data.DataSet)
         End Function
         
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GetRaceResult", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetRaceResult(ByVal tid As String, ByVal race As Integer, ByVal edate As String) As RaceResult
+            Dim results() As Object = Me.Invoke("GetRaceResult", New Object() {tid, race, edate})
+            Return CType(results(0),RaceResult)
+        End Function
+        
+        '''<remarks/>
+        Public Overloads Sub GetRaceResultAsync(ByVal tid As String, ByVal race As Integer, ByVal edate As String)
+            Me.GetRaceResultAsync(tid, race, edate, Nothing)
+        End Sub
+        
+        '''<remarks/>
+        Public Overloads Sub GetRaceResultAsync(ByVal tid As String, ByVal race As Integer, ByVal edate As String, ByVal userState As Object)
+            If (Me.GetRaceResultOperationCompleted Is Nothing) Then
+                Me.GetRaceResultOperationCompleted = AddressOf Me.OnGetRaceResultOperationCompleted
+            End If
+            Me.InvokeAsync("GetRaceResult", New Object() {tid, race, edate}, Me.GetRaceResultOperationCompleted, userState)
+        End Sub
+        
+        Private Sub OnGetRaceResultOperationCompleted(ByVal arg As Object)
+            If (Not (Me.GetRaceResultCompletedEvent) Is Nothing) Then
+                Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+                RaiseEvent GetRaceResultCompleted(Me, New GetRaceResultCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+            End If
+        End Sub
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GetPoolTotals", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function GetPoolTotals(ByVal tid As String, ByVal race As Integer) As System.Data.DataSet
+            Dim results() As Object = Me.Invoke("GetPoolTotals", New Object() {tid, race})
+            Return CType(results(0),System.Data.DataSet)
+        End Function
+        
     End Class
     
     '''<remarks/>

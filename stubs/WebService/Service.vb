@@ -97,6 +97,24 @@ Public Class Service
         Return t.DataSet
     End Function
 
+    ' The prices of a finished race of the day; the reason when the race has none yet.
+    Public Function GetRaceResult(tid As String, race As Integer, edate As String) As RaceResult
+        Dim t = Find(data.<track>, "tid", tid)
+        Dim prices = data.<price>.Where(Function(p) p.@tid = tid AndAlso CInt(p.@rce) = race AndAlso race < CInt(t.@crc) AndAlso edate = getAxsDate())
+        If Not prices.Any Then Return New RaceResult With {.exm = "NO RESULT YET FOR " & tid & " RACE " & race}
+        Return New RaceResult With {.exm = "success", .prc = prices.Select(Function(p) New Price With {.pol = p.@pol, .cmb = p.@cmb, .amt = CDec(p.@amt)}).ToArray}
+    End Function
+
+    ' The sums of the race's bets of the day per pool.
+    Public Function GetPoolTotals(tid As String, race As Integer) As DataSet
+        Dim t = Table("pools", "pol")
+        t.Columns.Add("amt", GetType(Decimal))
+        For Each g In data.<ticket>.Where(Function(k) k.@tid = tid AndAlso CInt(k.@rce) = race AndAlso k.@day = "0" AndAlso k.@typ = "BET").GroupBy(Function(k) k.@pol).OrderBy(Function(p) p.Key)
+            t.Rows.Add(g.Key, g.Sum(Function(k) CDec(k.@amt)))
+        Next
+        Return t.DataSet
+    End Function
+
     Private Function Table(name As String, ParamArray columns() As String) As DataTable
         Dim t = New DataSet(name).Tables.Add(name)
         For Each c In columns
