@@ -67,7 +67,7 @@ Public Class Reports
     End Sub
 
     ' The group's tickets in the dates, of the venue alone when one is chosen, in the report mode.
-    Private Function tickets(sDate As Date, eDate As Date) As DataTable
+    Public Function tickets(sDate As Date, eDate As Date) As DataTable
         TermGrpsMain.showWaiting()
         Try
             Return wsd.GetTransactions(org, grp, lid, sDate, eDate, ReportMode).Tables(0)

@@ -140,6 +140,20 @@ Namespace VELBERO
             Return CType(results(0),System.Data.DataSet)
         End Function
         
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/SetTeller", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function SetTeller(ByVal lid As Long, ByVal nam As String, ByVal pwd As String) As String
+            Dim results() As Object = Me.Invoke("SetTeller", New Object() {lid, nam, pwd})
+            Return CType(results(0),String)
+        End Function
+        
+        '''<remarks/>
+        <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/SetPassword", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+        Public Function SetPassword(ByVal org As String, ByVal grp As String, ByVal pwd As String) As String
+            Dim results() As Object = Me.Invoke("SetPassword", New Object() {org, grp, pwd})
+            Return CType(results(0),String)
+        End Function
+        
     End Class
     
     '''<remarks/>

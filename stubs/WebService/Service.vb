@@ -115,6 +115,20 @@ Public Class Service
         Return t.DataSet
     End Function
 
+    ' Keeps the teller's login for the venue; a teller needs a name.
+    Public Function SetTeller(lid As Long, nam As String, pwd As String) As String
+        Dim v = Find(data...<ven>, "lid", lid.ToString)
+        If String.IsNullOrWhiteSpace(nam) Then Return "REFUSED, TELLER NAME REQUIRED"
+        v.<teller>.Where(Function(t) t.@nam = nam).Remove()
+        v.Add(<teller nam=<%= nam %> pwd=<%= pwd %>/>)
+        Return "TELLER " & nam & " SAVED FOR " & v.@ven
+    End Function
+
+    Public Function SetPassword(org As String, grp As String, pwd As String) As String
+        Find(Find(data...<org>, "org", org).<grp>, "grp", grp).@pwd = pwd
+        Return "PASSWORD SAVED FOR GROUP " & grp
+    End Function
+
     Private Function Table(name As String, ParamArray columns() As String) As DataTable
         Dim t = New DataSet(name).Tables.Add(name)
         For Each c In columns
