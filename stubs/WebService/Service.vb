@@ -40,6 +40,7 @@ Public Class Service
         Return New Tracks With {.nts = list.Count, .trk = list.Select(Function(t) New Track With {.tid = t.@tid, .trk = t.@trk,
             .dat = getAxsDate(), .crc = CInt(t.@crc), .nrs = CInt(t.@nrs), .rcs = CInt(t.@rcs), .rce = CInt(t.@rce)}).ToArray}
     End Function
+
     ' The current race of the track goes back to the first.
     Public Function ResetProgram(tid As String) As String
         Dim t = Find(data.<track>, "tid", tid)
