@@ -88,7 +88,9 @@ Public Class LoginTests
                 Diagnostics.Process.Start("xdotool", If(keys = "", "key Escape", "key Return")).WaitForExit()
                 Dim ended = p.WaitForExit(30000)
                 If Not ended Then p.Kill()
-                Assert.True(ended, keys & p.StandardError.ReadToEnd)
+                Assert.True(ended, keys)
+                ' and ends with nothing on its console
+                Assert.Equal("", p.StandardError.ReadToEnd)
             End Using
         Next
     End Sub
