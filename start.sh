@@ -10,4 +10,4 @@ mono stubs/WebService/bin/Debug/net48/WebService.exe "$PORT" &
 ws=$!
 trap 'kill $ws' EXIT
 until (exec 3<>/dev/tcp/127.0.0.1/"$PORT") 2>/dev/null; do sleep 0.2; done
-http_proxy=http://127.0.0.1:$PORT MONO_IOMAP=all mono src/bin/Debug/net48/TermGrpsDORLERIA.exe
+FONTCONFIG_FILE=$PWD/fonts.conf http_proxy=http://127.0.0.1:$PORT MONO_IOMAP=all mono src/bin/Debug/net48/TermGrpsDORLERIA.exe
