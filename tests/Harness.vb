@@ -30,6 +30,17 @@ Public Module Harness
         Return f
     End Function
 
+    ' The program as a process of its own, through the stand-in; the login gets the xdotool keys
+    ' given, and the last key apart.
+    Public Function Program(keys As String, lastKey As String) As Diagnostics.Process
+        Dim psi As New Diagnostics.ProcessStartInfo("mono", "TermGrpsDORLERIA.exe") With {.UseShellExecute = False, .RedirectStandardError = True, .WorkingDirectory = AppDomain.CurrentDomain.BaseDirectory}
+        psi.EnvironmentVariables("http_proxy") = DirectCast(WebRequest.DefaultWebProxy, WebProxy).Address.ToString
+        Dim p = Diagnostics.Process.Start(psi)
+        Diagnostics.Process.Start("xdotool", "search --sync --onlyvisible --name ""TermGrps LOGIN"" windowfocus --sync " & keys).WaitForExit(30000)
+        Diagnostics.Process.Start("xdotool", "key " & lastKey).WaitForExit()
+        Return p
+    End Function
+
     Public Function Login(cmy As String, user As String, pass As String) As Action(Of Form)
         Return Sub(d)
                    Dim q = DirectCast(d, Question)

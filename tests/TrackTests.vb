@@ -46,6 +46,22 @@ Public Class TrackTests
         f.Close()
     End Sub
 
+    ' The error line's chime, which Mono loads on a thread of its own, leaves the program running:
+    ' NOTIFY RACE OFFICIAL with no track, clicked in the program run as a process of its own.
+    <Fact>
+    Public Sub ErrorLineChimeLeavesTheProgramRunning()
+        Dim f = Start(Login("VELBERO", "ANA", "ana1"))
+        Dim at = f.PointToClient(f.btnRof.PointToScreen(New Drawing.Point(20, 20)))
+        f.Close()
+        Pump(500)
+        Using p = Program("type --delay 20 ""VELBERO" & vbTab & "ANA" & vbTab & "ana1""", "Return")
+            Diagnostics.Process.Start("xdotool", $"search --sync --onlyvisible --name ""TermGrps WASP"" mousemove --window %1 {at.X} {at.Y} click 1").WaitForExit(30000)
+            Dim ended = p.WaitForExit(3000)
+            If Not ended Then p.Kill()
+            Assert.False(ended, p.StandardError.ReadToEnd)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub BankBalanceShowsAndRefreshes()
         Dim f = Start(Login("VELBERO", "ANA", "ana1"))
