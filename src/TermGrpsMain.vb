@@ -59,7 +59,10 @@ Public Class TermGrpsMain
             Do
                 labError.Text = Nothing
 
-                If qes.message(0, "TermGrps LOGIN", "ENTER   COMMUNITY NAME") = False Then Me.Close()
+                If qes.message(0, "TermGrps LOGIN", "ENTER   COMMUNITY NAME") = False Then
+                    Me.Close()
+                    End
+                End If
                 cmy = qes.commOut.ToUpper
                 user = qes.userOut.ToUpper
                 pass = qes.passOut
@@ -87,6 +90,10 @@ Public Class TermGrpsMain
                     wsd.Url = "http://sol.wasp-services.example/wsSOL.asmx"
                     cy = wsd.GetCommunity("SOL")
                     CmyName = "SOL"
+
+                Else
+                    cy = wsd.GetCommunity(cmy)
+                    CmyName = cmy
                 End If
 
                 odx = -1
@@ -150,7 +157,7 @@ Public Class TermGrpsMain
                 SetReportMode(My.Settings.reportMode)
                 SelectGroup()
                 getTracks()
-                If tk.trk Is Nothing Then
+                If tk Is Nothing OrElse tk.trk Is Nothing Then
                     displayErrorMessage("NO TRACKS RECEIVED   " & cmy)
                 Else
                     edate = Date.Parse(tk.trk(0).dat).ToString("yyyy-MM-MMMM-dd-dddd")
@@ -167,7 +174,9 @@ Public Class TermGrpsMain
             exportTimer.Enabled = False
 
         Catch ex As Exception
-            displayErrorMessage("COMMUNITY NOT FOUND!  " & cmy)
+            displayErrorMessage(If(SignedIn, ex.Message, "COMMUNITY NOT FOUND!  " & cmy))
+            qes.message(4, "TermGrps LOGIN", labError.Text)
+            My.Settings.Save()
             End
         End Try
     End Sub
@@ -188,9 +197,9 @@ Public Class TermGrpsMain
 #Region "Subs"
     Public Sub updateListVenues(lid As Long, nam As String)
         For r = 0 To lstVen.Items.Count - 1
-            If Not lstVen.Items(r).tag = Nothing Then
-                If lstVen.Items(r).Tag = lid Then
-                    lstVen.Items(r).SubItems(1).Text = nam
+            If Not cy.org(odx).grp(gdx).ven(r) Is Nothing Then
+                If cy.org(odx).grp(gdx).ven(r).lid = lid Then
+                    lstVen.Items(r) = nam
                 End If
             End If
         Next
@@ -435,7 +444,7 @@ Public Class TermGrpsMain
                 Application.DoEvents()
 
                 If tk.trk(0).nrs > 0 Then numRace.Maximum = tk.trk(0).nrs
-                If tk.trk(0).crc > 1 Then
+                If tk.trk(0).crc > 1 And tk.trk(0).crc < 99 Then
                     numRace.Value = tk.trk(0).crc - 1
                 Else
                     If tk.trk(0).crc > 1 And tk.trk(0).crc < 99 Then numRace.Value = tk.trk(0).crc - 1 Else numRace.Value = 1
@@ -491,6 +500,10 @@ Public Class TermGrpsMain
         lstTid.Items.Clear()
         tk = wsd.GetTracks("0")
 
+        If tk Is Nothing Then
+            grpTracks.Text = "AVAILABLE TRACKS    NONE"
+            Exit Sub
+        End If
 
         For cnt = 0 To tk.nts - 1
             Dim lst As New ListViewItem
@@ -498,11 +511,6 @@ Public Class TermGrpsMain
             lst.SubItems.Add(tk.trk(cnt).trk)
             lstTid.Items.Add(lst)
         Next
-
-        If tk Is Nothing Then
-            grpTracks.Text = "AVAILABLE TRACKS    NONE"
-            Exit Sub
-        End If
 
         If cmy.ToUpper = "ATR" Then
             grpTracks.Text = "AVAILABLE TRACKS    " & Date.Now.ToString("dd-MM-yyyy")
@@ -538,9 +546,15 @@ Public Class TermGrpsMain
         End If
         If qes.message(3, "RESET SELECTED TRACKS", "CLEAR AND RE-POPULATE RACES, CURRENT RACE, STATUS, MTP") Then
 
-            For Each seltid As ListViewItem In lstTid.SelectedItems
-                series = wsd.ResetProgram(seltid.Text)
-            Next
+            labError.Text = "RESET TRACK"
+            Try
+                For Each seltid As ListViewItem In lstTid.SelectedItems
+                    series = wsd.ResetProgram(seltid.Text)
+                    labError.Text &= "    " & seltid.Text & " " & series
+                Next
+            Catch ex As Exception
+                displayErrorMessage(labError.Text & "    NOT CONFIRMED, " & ex.Message)
+            End Try
         End If
 
     End Sub
@@ -616,7 +630,7 @@ Public Class TermGrpsMain
             btnRof.BackColor = Color.LightGreen
             Try
                 er = wsd.notifyRaceOfficial(cmy, mTid, mRace)
-                labError.Text = "NOTIFY RACE OFFICIAL    " & cmy & "-" & tid & "-" & mRace & " " & er
+                labError.Text = "NOTIFY RACE OFFICIAL    " & cmy & "-" & mTid & "-" & mRace & " " & er
             Catch ex As Exception
                 PlaySimpleSound()
                 labError.Text = "NOTIFY RACE OFFICIAL    NOT CONFIRMED, " & ex.Message
@@ -726,8 +740,12 @@ Public Class TermGrpsMain
         If odx = -1 Then Exit Sub
         balanceTimer.Interval = 60000
         Dim ac As New VELBERO.accountStatus
-        ac = wsd.GetBalance(cy.org(odx).bnk)
-        labBankBalance.Text = ac.bal.ToString("N")
+        Try
+            ac = wsd.GetBalance(cy.org(odx).bnk)
+            labBankBalance.Text = ac.bal.ToString("N")
+        Catch ex As Exception
+            displayErrorMessage(ex.Message)
+        End Try
 
         Application.DoEvents()
     End Sub

@@ -27,7 +27,8 @@ Public Class LoginTests
     <Fact>
     Public Sub LevelFiveAndWrongPasswordAreAskedAgain()
         Dim seen As New List(Of String)
-        Dim f = Start(Login("VELBERO", "ZOE", "zoe5"), Press("OK", seen), Login("VELBERO", "ANA", "nope"), Login("VELBERO", "BRUNO", "bruno2"))
+        ' a community that the service doesn't know is asked again, not taken for the one before
+        Dim f = Start(Login("VELBERO", "ZOE", "zoe5"), Press("OK", seen), Login("VELBERO", "ANA", "nope"), Login("POST", "ANA", "POKER"), Login("VELBERO", "BRUNO", "bruno2"))
         Assert.Contains("UNATHORIZED USER" & vbCrLf & vbCrLf & "LEVEL 5", seen(0))
         Assert.Contains("Organization:-VELNORTE", f.Text)
         Assert.Equal("NORTE-B", grp)
@@ -45,6 +46,8 @@ Public Class LoginTests
         Assert.Equal("", f.lstInfo.Items(3).SubItems(1).Text)
         Assert.Equal(0L, lid)
         Assert.Equal(3, f.lstVen.Items.Count)
+        f.updateListVenues(1102, "CAFE NUEVO")
+        Assert.Equal({"BAR CENTRAL", "CAFE NUEVO", "LA ESQUINA"}, f.lstVen.Items.Cast(Of String))
 
         f.lstTid.Items(2).Selected = True
         Click(f.lstTid)
@@ -82,6 +85,11 @@ Public Class LoginTests
         Pump(500)
         For Each keys In {"type --delay 20 NOWHERE", ""}
             Using p = Program(keys, If(keys = "", "Escape", "Return"))
+                ' the unknown community's error stays until its OK
+                If keys <> "" Then
+                    Assert.False(p.WaitForExit(3000))
+                    Diagnostics.Process.Start("xdotool", "search --sync --onlyvisible --name ""TermGrps LOGIN"" windowfocus --sync key Return").WaitForExit(30000)
+                End If
                 Dim ended = p.WaitForExit(30000)
                 If Not ended Then p.Kill()
                 Assert.True(ended, keys)

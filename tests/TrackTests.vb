@@ -71,6 +71,10 @@ Public Class TrackTests
         svc.data...<org>.First.@bal = "1000.5"
         GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.balanceTimer, {EventArgs.Empty})
         Assert.Equal(1000.5D.ToString("N"), f.labBankBalance.Text)
+        ' a network failure goes to the error line, and the program goes on
+        Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:1")
+        GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.balanceTimer, {EventArgs.Empty})
+        Assert.Contains("ConnectFailure", f.labError.Text)
         f.Close()
     End Sub
 
