@@ -69,11 +69,12 @@ Public Class TrackTests
         Assert.Equal(152340.75D.ToString("N"), f.labBankBalance.Text)
         Assert.Equal(60000, f.balanceTimer.Interval)
         svc.data...<org>.First.@bal = "1000.5"
-        GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.balanceTimer, {EventArgs.Empty})
+        Dim tick = GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance)
+        tick.Invoke(f.balanceTimer, {EventArgs.Empty})
         Assert.Equal(1000.5D.ToString("N"), f.labBankBalance.Text)
         ' a network failure goes to the error line, and the program goes on
         Net.WebRequest.DefaultWebProxy = New Net.WebProxy("http://127.0.0.1:1")
-        GetType(Timer).GetMethod("OnTick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(f.balanceTimer, {EventArgs.Empty})
+        tick.Invoke(f.balanceTimer, {EventArgs.Empty})
         Assert.Contains("ConnectFailure", f.labError.Text)
         f.Close()
     End Sub
