@@ -100,8 +100,7 @@ Public Class TermGrpsMain
                 gdx = -1
 
                 If cy.exm = "success" Then
-                    Dim usr As New VELBERO.UserInfo
-                    usr = wsd.GetUserStatus(user, pass)
+                    Dim usr As VELBERO.UserInfo = wsd.GetUserStatus(user, pass)
                     manager = usr.nam
                     managerLevel = usr.lev
 
@@ -147,10 +146,6 @@ Public Class TermGrpsMain
 
 
                 hub = "Example Hub"
-                Dim AssyCmy As String = String.Empty
-
-                If cmy = "PLE" Then AssyCmy = "PGG" Else AssyCmy = cmy
-
                 Me.Text = "TermGrps WASP Version " & tagVr & " - HUB:-" & hub & " Community:-" & cmy & " Organization:-" & org & "              Copyright Sylavik, Inc.  2017-2018"
 
                 SignedIn = True
@@ -303,9 +298,7 @@ Public Class TermGrpsMain
 
     Private Function GetVdx(g As String) As Integer
         GetVdx = -1
-        Dim ven As String
         For i = 0 To cy.org(odx).grp(gdx).nvn - 1
-            ven = cy.org(odx).grp(gdx).ven(i).ven.ToUpper
             If cy.org(odx).grp(gdx).ven(i).ven.ToUpper = g.ToUpper Then
                 GetVdx = i
                 Exit Function
@@ -482,7 +475,7 @@ Public Class TermGrpsMain
                 rfm.rcs = tk.trk(0).rcs
                 rfm.rce = tk.trk(0).rce
 
-                If Int32.Parse(tk.trk(0).crc) > 1 And Int32.Parse(tk.trk(0).crc) < 99 Then rfm.race = Int32.Parse(tk.trk(0).crc) - 1 Else rfm.race = 1
+                If tk.trk(0).crc > 1 And tk.trk(0).crc < 99 Then rfm.race = tk.trk(0).crc - 1 Else rfm.race = 1
 
 
                 rfm.edate = wsd.getAxsDate
@@ -739,9 +732,8 @@ Public Class TermGrpsMain
     Private Sub balanceTimer_Tick(sender As Object, e As EventArgs) Handles balanceTimer.Tick
         If odx = -1 Then Exit Sub
         balanceTimer.Interval = 60000
-        Dim ac As New VELBERO.accountStatus
         Try
-            ac = wsd.GetBalance(cy.org(odx).bnk)
+            Dim ac As VELBERO.accountStatus = wsd.GetBalance(cy.org(odx).bnk)
             labBankBalance.Text = ac.bal.ToString("N")
         Catch ex As Exception
             displayErrorMessage(ex.Message)
