@@ -1,7 +1,7 @@
 Public Class TermGrpsMain
 
     Private _inactiveTimeRetriever As cIdleTime
-    Private idleSec As Integer = 0
+    Private idleMinutes As Integer = 0
     Private tk As New VELBERO.Tracks
     Private ds As DataSet
     Private exp As New exportFile, pnt As New Reports, msg As New SndMsg
@@ -131,7 +131,7 @@ Public Class TermGrpsMain
                 org = cy.org(odx).org
                 grp = cy.org(odx).grp(gdx).grp
                 exx = cy.org(odx).grp(gdx).exx
-                idleSec = cy.org(odx).grp(gdx).idl
+                idleMinutes = cy.org(odx).grp(gdx).idl
                 InactivityTimer.Interval = 1000
                 InactivityTimer.Start()
                 balanceTimer.Start()
@@ -209,7 +209,7 @@ Public Class TermGrpsMain
             ven = ""
             vdx = -1
             DisplaySelected()
-            idleSec = cy.org(odx).grp(gdx).idl
+            idleMinutes = cy.org(odx).grp(gdx).idl
             DisplayVen()
 
         Catch ex As Exception
@@ -601,7 +601,7 @@ Public Class TermGrpsMain
 
 #End Region
 
-#Region "Funtions"
+#Region "Functions"
 
     Private Sub btnRof_Click(sender As Object, e As EventArgs) Handles btnRof.Click
         labError.Text = Nothing
@@ -712,7 +712,7 @@ Public Class TermGrpsMain
 
                 labInactive.Text = $"Inactive {CInt(ti.TotalSeconds)}sec."
 
-                If ti.totalseconds > (idleSec * 60) Then
+                If ti.totalseconds > (idleMinutes * 60) Then
                     InactivityTimer.Stop()
 
                     GetGrp()
