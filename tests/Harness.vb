@@ -77,6 +77,13 @@ Public Module Harness
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
     End Sub
 
+    ' Selects the track of that row alone and clicks the list, as the user does.
+    Public Sub SelectTrack(f As TermGrpsMain, index As Integer)
+        f.lstTid.SelectedItems.Clear()
+        f.lstTid.Items(index).Selected = True
+        Click(f.lstTid)
+    End Sub
+
     ' Lets the form's timers run for a while.
     Public Sub Pump(ms As Integer)
         Dim t = Date.Now.AddMilliseconds(ms)

@@ -49,8 +49,7 @@ Public Class LoginTests
         f.updateListVenues(1102, "CAFE NUEVO")
         Assert.Equal({"BAR CENTRAL", "CAFE NUEVO", "LA ESQUINA"}, f.lstVen.Items.Cast(Of String))
 
-        f.lstTid.Items(2).Selected = True
-        Click(f.lstTid)
+        SelectTrack(f, 2)
         Assert.Equal("GPX", f.txtTid.Text)
         Assert.Equal("12", f.labNrs.Text)
         Assert.Equal(6D, f.numRace.Value)

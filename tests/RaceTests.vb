@@ -9,8 +9,7 @@ Public Class RaceTests
         Dim f = Start(Login("VELBERO", "ANA", "ana1"))
         f.btnResult.PerformClick()
         Assert.Equal("SELECT TRACK", f.labError.Text)
-        f.lstTid.Items(0).Selected = True
-        Click(f.lstTid)
+        SelectTrack(f, 0)
         f.btnResult.PerformClick()
         Pump(1000)
         Assert.Equal("AQU   " & Date.Today.ToString("yyyy-MM-dd"), rfm.labTrack.Text)
@@ -35,8 +34,7 @@ Public Class RaceTests
         tid = ""
         f.btnPoolTotals.PerformClick()
         Assert.Equal("SELECT TRACK", f.labError.Text)
-        f.lstTid.Items(0).Selected = True
-        Click(f.lstTid)
+        SelectTrack(f, 0)
         f.btnPoolTotals.PerformClick()
         Assert.Equal("AQU   RACE 3", fod.labTrack.Text)
         Assert.Equal("EXA 17.00", String.Join(" ", fod.lstPools.Items(0).SubItems.Cast(Of ListViewItem.ListViewSubItem).Select(Function(s) s.Text)))

@@ -92,8 +92,7 @@ Public Class ReportTests
         tid = ""
         f.btnEntries.PerformClick()
         Assert.Equal("SELECT TRACK", f.labError.Text)
-        f.lstTid.Items(0).Selected = True
-        Click(f.lstTid)
+        SelectTrack(f, 0)
         Assert.Contains("3 4 FAST LANE", Report(f, "ENTRIES", Dates(today, today)))
         Assert.Null(Report(f, "ENTRIES", Dates(today.AddDays(-1), today)))
         Assert.Equal($"NO ENTRIES FOR AQU ON {Day(-1)}", f.labError.Text)

@@ -3,13 +3,6 @@ Imports System.Xml.Linq
 
 Public Class TrackTests
 
-    Private Function SelectTrack(f As TermGrpsMain, index As Integer) As TermGrpsMain
-        f.lstTid.SelectedItems.Clear()
-        f.lstTid.Items(index).Selected = True
-        Click(f.lstTid)
-        Return f
-    End Function
-
     <Fact>
     Public Sub ResetTrackSetsTheCurrentRaceBack()
         Dim f = Start(Login("VELBERO", "ANA", "ana1"))
